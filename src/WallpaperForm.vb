@@ -1,0 +1,4 @@
+Public Class WallpaperForm
+    Inherits Form
+
+End Class
