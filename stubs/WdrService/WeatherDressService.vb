@@ -20,7 +20,7 @@ Public Class WeatherDressService
 
     Public Sub New(placeLines As String(), clothesLines As String())
         For Each line In placeLines
-            If line.Trim() <> "" Then places(line.Split(","c)(0)) = line
+            If line.Trim() <> "" AndAlso Not line.StartsWith("#") Then places(line.Split(","c)(0)) = line
         Next
         For Each line In clothesLines
             If line.Trim() <> "" AndAlso Not line.StartsWith("#") Then clothes.Add(line.Split("|"c))
