@@ -55,8 +55,9 @@ Public Class WeatherDressService
 
     ' Name,Region,cc,lat|long
     Private Function getLocationDetails(locationName As String) As String
-        If Not places.ContainsKey(locationName.Trim()) Then Throw New ArgumentException("Unknown place: " & locationName)
-        Return places(locationName.Trim())
+        Dim details As String = Nothing
+        If Not places.TryGetValue(locationName.Trim(), details) Then Throw New ArgumentException("Unknown place: " & locationName)
+        Return details
     End Function
 
     ' Six-hour periods from the current one to the end of the day `days` after today, joined by "^".
@@ -64,8 +65,10 @@ Public Class WeatherDressService
         Dim lat = Double.Parse(wdrLat.Replace(","c, "."c), Inv)
         Dim lon = Double.Parse(wdrLong.Replace(","c, "."c), Inv)
         Dim entries As New List(Of String)
-        Dim period = Date.Today.AddHours(Date.Now.Hour \ 6 * 6)
-        While period < Date.Today.AddDays(days + 1)
+        Dim now = Date.Now
+        Dim period = now.Date.AddHours(now.Hour \ 6 * 6)
+        Dim last = now.Date.AddDays(days + 1)
+        While period < last
             entries.Add(Forecast(lat, lon, period))
             period = period.AddHours(6)
         End While
@@ -132,7 +135,8 @@ Public Class WeatherDressService
 
     ' time|user|report, newest first, joined by "^".
     Private Function getReportItems(_loc As String) As String
-        Return If(reports.ContainsKey(_loc), String.Join("^", reports(_loc)), "")
+        Dim placeReports As List(Of String) = Nothing
+        Return If(reports.TryGetValue(_loc, placeReports), String.Join("^", placeReports), "")
     End Function
 
 End Class
