@@ -2,6 +2,7 @@ Imports Microsoft.Win32
 Imports System.Net
 Imports System.Xml
 Imports System.IO
+Imports System.Globalization
 Public Class Form1
     Public myWdr As New WebServices.WeatherDressService
     Public myLong As String
@@ -57,11 +58,11 @@ Public Class Form1
 
         objWebRequest.Timeout = 2000
         Try
-            Dim objWebResponse As WebResponse = objWebRequest.GetResponse()
-            Dim objStreamReader As New XmlTextReader(objWebResponse.GetResponseStream())
-            Dim ds As New DataSet
-            ds.ReadXml(objStreamReader)
-            Return ds.Tables(0)
+            Using objWebResponse As WebResponse = objWebRequest.GetResponse(), objStreamReader As New XmlTextReader(objWebResponse.GetResponseStream())
+                Dim ds As New DataSet
+                ds.ReadXml(objStreamReader)
+                Return ds.Tables(0)
+            End Using
 
         Catch
             Return Nothing
@@ -110,7 +111,9 @@ Public Class Form1
     Public Sub LoadImageFromUrl(ByRef url As String, ByVal pb As PictureBox)
         Dim request As HttpWebRequest = DirectCast(WebRequest.Create(url), HttpWebRequest)
         Dim response As HttpWebResponse = DirectCast(request.GetResponse(), HttpWebResponse)
-        Dim bmp As Image = Image.FromStream(response.GetResponseStream())
+        Dim ms As New MemoryStream
+        response.GetResponseStream().CopyTo(ms)
+        Dim bmp As Image = Image.FromStream(ms)
         response.Close()
         pb.SizeMode = PictureBoxSizeMode.StretchImage
         pb.Image = bmp
@@ -154,7 +157,7 @@ Public Class Form1
             myLong = myLcCoordinates(1)
             Dim strWdrItemType() As String
             strWdrItemType = lstForecast.SelectedItem.ToString.Split("|")
-            myWdrConditions = myWdr.getYr(ShowDecimalRound(myLat, 3), ShowDecimalRound(myLong, 3), strWdrItemType(1))
+            myWdrConditions = myWdr.getYr(Convert.ToString(ShowDecimalRound(Decimal.Parse(myLat, CultureInfo.InvariantCulture), 3), CultureInfo.InvariantCulture), Convert.ToString(ShowDecimalRound(Decimal.Parse(myLong, CultureInfo.InvariantCulture), 3), CultureInfo.InvariantCulture), strWdrItemType(1))
             Dim myWallpaper As String
             Dim myItem() As String
             Dim arrWallpaper() As String = myWdrConditions.Split("^")
@@ -169,7 +172,7 @@ Public Class Form1
                             If ddlTemp.SelectedIndex = 0 Then
                                 ' celsius 
                                 lstWeather.Items.Add(myWallpaper)
-                                lstWeatherForecast.Items.Add(myWallpaper, c)
+                                lstWeatherForecast.Items.Add(myWallpaper, CStr(c))
 
                                 Dim myWdrImgFiles As String
 
@@ -182,12 +185,13 @@ Public Class Form1
                                 Dim myFile As IO.FileInfo
                                 For Each myFile In myFiles
                                     If myWdrImgFiles = myFile.Name Then
-                                        Dim Img As Image = Image.FromFile(myFile.FullName)
-                                        imgWdr.Images.Add(c, Img)
+                                        Using Img As Image = Image.FromFile(myFile.FullName)
+                                            imgWdr.Images.Add(c, New Bitmap(Img))
+                                        End Using
                                         lstWeatherForecast.Items(c).ImageKey = c
-                                        c = c + 1
                                     End If
                                 Next
+                                c = c + 1
 
                             Else
                                 ' fahrenheit
@@ -196,7 +200,7 @@ Public Class Form1
                                 Dim myWdrImgFiles As String
                                 myWallpaper = myItem(0) & " " & myItem(1) & " " & toFarh(myItem(2)) & " " & myItem(3).Replace("C", "F") & " " & myItem(4) & " " & myItem(5) & " " & myItem(6) & " " & myItem(7)
                                 lstWeather.Items.Add(myWallpaper)
-                                lstWeatherForecast.Items.Add(myWallpaper, c)
+                                lstWeatherForecast.Items.Add(myWallpaper, CStr(c))
 
                                 myWdrImgFiles = getWdrImg(myItem(7), myItem(1))
 
@@ -210,12 +214,13 @@ Public Class Form1
                                 Dim myFile As IO.FileInfo
                                 For Each myFile In myFiles
                                     If myWdrImgFiles = myFile.Name Then
-                                        Dim Img As Image = Image.FromFile(myFile.FullName)
-                                        imgWdr.Images.Add(c, Img)
+                                        Using Img As Image = Image.FromFile(myFile.FullName)
+                                            imgWdr.Images.Add(c, New Bitmap(Img))
+                                        End Using
                                         lstWeatherForecast.Items(c).ImageKey = c
-                                        c = c + 1
                                     End If
                                 Next
+                                c = c + 1
                             End If
                             Dim myImg As String
                             myImg = getWdrImg(CInt(myItem(7)), myItem(1))
@@ -231,6 +236,7 @@ Public Class Form1
             If lstWeather.Items.Count > 0 Then lstWeather.SelectedIndex = 0
 
         Catch ex As Exception
+            lblInfo.Text = "Issues..." & ex.Message.ToString
         End Try
 
     End Function
@@ -446,6 +452,7 @@ Public Class Form1
         Dim rk As RegistryKey = _
         Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         rk.SetValue(name, path)
+        rk.Close()
 
     End Sub
 
@@ -453,6 +460,7 @@ Public Class Form1
         Dim rk As RegistryKey = _
         Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         rk.DeleteValue(name, False)
+        rk.Close()
     End Sub
 
     Private Sub VisitWdr_Click(sender As System.Object, e As System.EventArgs) Handles VisitWdr.Click

@@ -28,6 +28,7 @@ Public Class WeatherTests
     <Test>
     Public Sub UpdateForATypedPlaceShowsItsForecastAndClothing()
         Using form = ShowNewForm()
+            Dim oslo = Entries(form)
             Dim forecast = UpdateFor(form, "bergen")
             Assert.AreEqual("Bergen", form.txtLocation.Text)
             Assert.AreEqual("Bergen", SavedSetting("location"))
@@ -42,6 +43,15 @@ Public Class WeatherTests
             UpdateFor(form, "Atlantis")
             Assert.AreEqual("Bergen, Hordaland NO", form.Label1.Text)
             CollectionAssert.AreEqual(forecast, Entries(form))
+
+            ' A system culture with a decimal comma reads the service's coordinates alike.
+            Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("nb-NO")
+            Try
+                CollectionAssert.AreEqual(oslo, UpdateFor(form, "Oslo"))
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
         End Using
     End Sub
 
