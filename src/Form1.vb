@@ -391,7 +391,7 @@ Public Class Form1
 
     End Function
 
-    Private Sub txtLocation_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLocation.GotFocus
+    Private Sub txtLocation_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLocation.GotFocus
         txtLocation.Focus()
         txtLocation.SelectAll()
     End Sub
@@ -425,7 +425,7 @@ Public Class Form1
         Me.Visible = True
     End Sub
 
-    Private Sub showMeWdr_DoubleClick(sender As System.Object, e As System.EventArgs) Handles showMeWdr.Click
+    Private Sub showMeWdr_Click(sender As System.Object, e As System.EventArgs) Handles showMeWdr.Click
         Me.Show()
         Me.Focus()
         Me.WindowState = FormWindowState.Normal
@@ -511,7 +511,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnForecastMe.Click
+    Private Sub btnForecastMe_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnForecastMe.Click
         Try
             Dim twitt As New WebServices.WeatherDressService
 
@@ -576,7 +576,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Button2_Click_1(sender As System.Object, e As System.EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         getMap()
 
 
