@@ -13,7 +13,7 @@ Public Class Form1
     Dim btnToggle1 As Syvotia.ToggleButton.ToggleButton
     Public tempCond As String
     Public condCode As String
-    Public genDre As String
+    Public genCode As String
     Public itemImgDomain As String = "http://clothing-forecast.example/wdr/"
     Public myjQuery As String = "<script src='http://ajax.googleapis.com/ajax/libs/jquery/1.4.2/jquery.min.js'></script>"
     Public myjQueryAction As String = "<script>if (jQuery) {    } else {   alert('NOT LOADED'); }</script>"
@@ -155,28 +155,28 @@ Public Class Form1
             myLcCoordinates = myLcDetails(3).Split("|")
             myLat = myLcCoordinates(0)
             myLong = myLcCoordinates(1)
-            Dim strWdrItemType() As String
-            strWdrItemType = lstForecast.SelectedItem.ToString.Split("|")
-            myWdrConditions = myWdr.getYr(Convert.ToString(ShowDecimalRound(Decimal.Parse(myLat, CultureInfo.InvariantCulture), 3), CultureInfo.InvariantCulture), Convert.ToString(ShowDecimalRound(Decimal.Parse(myLong, CultureInfo.InvariantCulture), 3), CultureInfo.InvariantCulture), strWdrItemType(1))
-            Dim myWallpaper As String
+            Dim strForecastPeriod() As String
+            strForecastPeriod = lstForecast.SelectedItem.ToString.Split("|")
+            myWdrConditions = myWdr.getYr(Convert.ToString(ShowDecimalRound(Decimal.Parse(myLat, CultureInfo.InvariantCulture), 3), CultureInfo.InvariantCulture), Convert.ToString(ShowDecimalRound(Decimal.Parse(myLong, CultureInfo.InvariantCulture), 3), CultureInfo.InvariantCulture), strForecastPeriod(1))
+            Dim myForecast As String
             Dim myItem() As String
-            Dim arrWallpaper() As String = myWdrConditions.Split("^")
+            Dim arrForecast() As String = myWdrConditions.Split("^")
             lstWeatherForecast.Items.Clear()
             lstWeather.Items.Clear()
             imgWdr.Images.Clear()
-            For Each myWallpaper In arrWallpaper
-                If myWallpaper <> "" Then
-                    myItem = myWallpaper.Split(" ")
+            For Each myForecast In arrForecast
+                If myForecast <> "" Then
+                    myItem = myForecast.Split(" ")
                     Try
                         If myItem(7) <> "" Then
                             If ddlTemp.SelectedIndex = 0 Then
                                 ' celsius 
-                                lstWeather.Items.Add(myWallpaper)
-                                lstWeatherForecast.Items.Add(myWallpaper, CStr(c))
+                                lstWeather.Items.Add(myForecast)
+                                lstWeatherForecast.Items.Add(myForecast, CStr(c))
 
-                                Dim myWdrImgFiles As String
+                                Dim myWdrImgFile As String
 
-                                myWdrImgFiles = getWdrImg(myItem(7), myItem(1))
+                                myWdrImgFile = getWdrImg(myItem(7), myItem(1))
                                 Dim myPath As String
 
                                 myPath = System.IO.Path.GetDirectoryName(Application.ExecutablePath)
@@ -184,7 +184,7 @@ Public Class Form1
                                 Dim myFiles() As IO.FileInfo = myDirInfo.GetFiles
                                 Dim myFile As IO.FileInfo
                                 For Each myFile In myFiles
-                                    If myWdrImgFiles = myFile.Name Then
+                                    If myWdrImgFile = myFile.Name Then
                                         Using Img As Image = Image.FromFile(myFile.FullName)
                                             imgWdr.Images.Add(c, New Bitmap(Img))
                                         End Using
@@ -197,12 +197,12 @@ Public Class Form1
                                 ' fahrenheit
                                 txtTemp.Text = myItem(2) & " " & myItem(3)
 
-                                Dim myWdrImgFiles As String
-                                myWallpaper = myItem(0) & " " & myItem(1) & " " & toFarh(myItem(2)) & " " & myItem(3).Replace("C", "F") & " " & myItem(4) & " " & myItem(5) & " " & myItem(6) & " " & myItem(7)
-                                lstWeather.Items.Add(myWallpaper)
-                                lstWeatherForecast.Items.Add(myWallpaper, CStr(c))
+                                Dim myWdrImgFile As String
+                                myForecast = myItem(0) & " " & myItem(1) & " " & toFarh(myItem(2)) & " " & myItem(3).Replace("C", "F") & " " & myItem(4) & " " & myItem(5) & " " & myItem(6) & " " & myItem(7)
+                                lstWeather.Items.Add(myForecast)
+                                lstWeatherForecast.Items.Add(myForecast, CStr(c))
 
-                                myWdrImgFiles = getWdrImg(myItem(7), myItem(1))
+                                myWdrImgFile = getWdrImg(myItem(7), myItem(1))
 
                                 Dim myPath As String
 
@@ -213,7 +213,7 @@ Public Class Form1
                                 Dim myFiles() As IO.FileInfo = myDirInfo.GetFiles
                                 Dim myFile As IO.FileInfo
                                 For Each myFile In myFiles
-                                    If myWdrImgFiles = myFile.Name Then
+                                    If myWdrImgFile = myFile.Name Then
                                         Using Img As Image = Image.FromFile(myFile.FullName)
                                             imgWdr.Images.Add(c, New Bitmap(Img))
                                         End Using
@@ -279,10 +279,10 @@ Public Class Form1
             End If
 
             txtCond.Text = myDetailsArr(6) & vbNewLine & myDetailsArr(5) & " " & myDetailsArr(4)
-            genDre = ddlGender.SelectedIndex.ToString
+            genCode = ddlGender.SelectedIndex.ToString
             strTempCond = myWdr.getCodeTemp(myDetailsArr(2), myDetailsArr(3))
             strCondCode = myWdr.getCodeCondYr(myDetailsArr(7))
-            strWdrItems = myWdr.getWdrItems(strTempCond, strCondCode, genDre)
+            strWdrItems = myWdr.getWdrItems(strTempCond, strCondCode, genCode)
             tempCond = strTempCond
             condCode = strCondCode
             AddClothingItemsMyListView(strWdrItems)
@@ -585,7 +585,7 @@ Public Class Form1
         pnlMap.Visible = True
         pnlMap.Left = 12
 
-        Dim myJson As String
+        Dim myMapScript As String
         Dim myUrl As String = txtLocation.Text
         Dim myApiKey As String = "YOUR_BING_MAPS_KEY"
         Dim myLcInfo As String
@@ -597,7 +597,7 @@ Public Class Form1
         myLat = myLcCoordinates(0)
         myLong = myLcCoordinates(1)
 
-        myJson = "<script type='text/javascript' src='http://ecn.dev.virtualearth.net/mapcontrol/mapcontrol.ashx?v=7.0'></script>" & _
+        myMapScript = "<script type='text/javascript' src='http://ecn.dev.virtualearth.net/mapcontrol/mapcontrol.ashx?v=7.0'></script>" & _
         "<script type='text/javascript'>  var map = null; var domain='http://clothing-forecast.example/';" & vbTab & "var wIcon=domain+'images/yr/';" & vbTab & "var url=domain+'json.aspx?lat=21&lng=21&days=1';   function GetMap() " & _
             " { map = new Microsoft.Maps.Map(document.getElementById('mapDiv'), { credentials: '" & myApiKey & "', center: new Microsoft.Maps.Location(" & myLat & ", " & myLong & "), zoom: 8}); " & _
             "  }function addPin() { if(map.getCenter()) { var pin = new Microsoft.Maps.Pushpin(map.getCenter(), {draggable: true});  " & _
@@ -612,7 +612,7 @@ Public Class Form1
             " }</script> "
 
         DisplayHtml(WebBrowser1, "<!DOCTYPE html>" & myStyle & _
-                    "" & myJson & " <body onload='GetMap();addPin();'>" & _
+                    "" & myMapScript & " <body onload='GetMap();addPin();'>" & _
                     " <div id='mapDiv' style='position:relative; width:984px; height:456px;'></div>" & myjQuery & myjQueryAction & "</body></html>")
 
 
