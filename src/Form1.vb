@@ -34,14 +34,14 @@ Public Class Form1
             For Each adapter As System.Net.NetworkInformation.NetworkInterface In nics
                 Dim properties As System.Net.NetworkInformation.IPInterfaceProperties = adapter.GetIPProperties()
                 For Each dns As System.Net.IPAddress In properties.DnsAddresses
-                    If adapter.Name.ToString.Contains("Wire") Or adapter.Name.ToString.Contains("lan") Then
+                    If adapter.Name.Contains("Wire") Or adapter.Name.Contains("lan") Then
                         Return dns.ToString()
 
                     End If
                 Next
             Next
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString)
+            MessageBox.Show(ex.Message)
 
         End Try
 
@@ -102,7 +102,7 @@ Public Class Form1
             My.Computer.Registry.SetValue(myRegPath, "genderSetting", ddlGender.SelectedIndex.ToString)
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString)
+            MessageBox.Show(ex.Message)
 
         End Try
 
@@ -149,9 +149,9 @@ Public Class Form1
             Dim myLcDetails(), myLcCoordinates() As String
             myLcInfo = myWdr.getLocationDetails(txtLocation.Text)
             myLcDetails = myLcInfo.Split(",")
-            txtLocation.Text = myLcDetails(0).ToString
-            writeSettings(myLcDetails(0).ToString)
-            Label1.Text = "" & myLcDetails(0).ToString & ", " & myLcDetails(1) & " " & myLcDetails(2).ToUpper
+            txtLocation.Text = myLcDetails(0)
+            writeSettings(myLcDetails(0))
+            Label1.Text = myLcDetails(0) & ", " & myLcDetails(1) & " " & myLcDetails(2).ToUpper
             myLcCoordinates = myLcDetails(3).Split("|")
             myLat = myLcCoordinates(0)
             myLong = myLcCoordinates(1)
@@ -208,8 +208,6 @@ Public Class Form1
 
                                 myPath = System.IO.Path.GetDirectoryName(Application.ExecutablePath)
                                 Dim myDirInfo As New IO.DirectoryInfo(myPath & "\images\")
-                                Dim myDirsInfo() As IO.DirectoryInfo = myDirInfo.GetDirectories
-
                                 Dim myFiles() As IO.FileInfo = myDirInfo.GetFiles
                                 Dim myFile As IO.FileInfo
                                 For Each myFile In myFiles
@@ -222,9 +220,6 @@ Public Class Form1
                                 Next
                                 c = c + 1
                             End If
-                            Dim myImg As String
-                            myImg = getWdrImg(CInt(myItem(7)), myItem(1))
-
                         End If
                     Catch ex As Exception
 
@@ -236,16 +231,14 @@ Public Class Form1
             If lstWeather.Items.Count > 0 Then lstWeather.SelectedIndex = 0
 
         Catch ex As Exception
-            lblInfo.Text = "Issues..." & ex.Message.ToString
+            lblInfo.Text = "Issues..." & ex.Message
         End Try
 
     End Function
 
 
     Function ShowDecimalRound(ByVal Argument As Decimal, ByVal Digits As Integer)
-        Dim Temp As Decimal
-        Temp = Decimal.Round(Argument, Digits)
-        Return Temp
+        Return Decimal.Round(Argument, Digits)
 
 
     End Function
@@ -262,10 +255,7 @@ Public Class Form1
 
     Function cmdWeatherDressMe(ByVal myWeatherDetails As String)
         Try
-            Dim myGender As String
-            Dim myDetails As String = myWeatherDetails
-            Dim myDetail As String
-            Dim myDetailsArr() As String = myDetails.Split(" ")
+            Dim myDetailsArr() As String = myWeatherDetails.Split(" ")
             Dim strItemImg As String
             Dim strTempCond As String
             Dim strCondCode As String
@@ -291,9 +281,7 @@ Public Class Form1
             wdrNotify.Text = txtLocation.Text & " " & txtTemp.Text
             wdrNotify.BalloonTipTitle = txtLocation.Text & " " & txtTemp.Text
             wdrNotify.ShowBalloonTip(3)
-            Dim tTitle As String
-            tTitle = txtLocation.Text
-            wbrAd.Navigate("http://clothing-forecast.example/wdr/ads/?wdr=" & tTitle)
+            wbrAd.Navigate("http://clothing-forecast.example/wdr/ads/?wdr=" & txtLocation.Text)
 
         Catch ex As Exception
 
@@ -319,7 +307,7 @@ Public Class Form1
 
     End Function
     Private Sub AddClothingItemsMyListView(ByVal wdrItems As String)
-        Dim myClotheItem, myDescItem, myItemIdx, strImgItem, strTitleItem, strDescrItem As String
+        Dim myClotheItem, strImgItem, strTitleItem, strDescrItem As String
         lblInfo.Text = "Loading list..."
         Dim intItem As Integer
         Try
@@ -346,7 +334,7 @@ Public Class Form1
                 lblInfo.Text = " last update " & Date.Now.ToString("MMMM dd, yyyy H:mm")
             End If
         Catch ex As Exception
-            lblInfo.Text = "Issues..." & ex.Message.ToString
+            lblInfo.Text = "Issues..." & ex.Message
 
         End Try
 
@@ -526,7 +514,7 @@ Public Class Form1
             End If
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString())
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -534,9 +522,7 @@ Public Class Form1
     Public Function base64Encode(ByVal data As String) As String
         Dim encData_byte(data.Length - 1) As Byte
         encData_byte = System.Text.Encoding.UTF8.GetBytes(data)
-        Dim encodedData As String = _
-        Convert.ToBase64String(encData_byte)
-        Return encodedData
+        Return Convert.ToBase64String(encData_byte)
     End Function
 
     Public Function base64Decode(ByVal data As String) As String
@@ -551,8 +537,7 @@ Public Class Form1
         Dim decoded_char(charCount - 1) As Char
         utf8Decode.GetChars(todecode_byte, 0, _
             todecode_byte.Length, decoded_char, 0)
-        Dim result As New [String](decoded_char)
-        Return result
+        Return New String(decoded_char)
     End Function
 
     Private Sub txtTwittReport_TextChanged(sender As System.Object, e As System.EventArgs) Handles txtTwittReport.TextChanged
@@ -586,7 +571,6 @@ Public Class Form1
         pnlMap.Left = 12
 
         Dim myMapScript As String
-        Dim myUrl As String = txtLocation.Text
         Dim myApiKey As String = "YOUR_BING_MAPS_KEY"
         Dim myLcInfo As String
         Dim myLcDetails(), myLcCoordinates() As String
