@@ -275,7 +275,7 @@ Public Class Form1
             strWdrItems = myWdr.getWdrItems(strTempCond, strCondCode, genCode)
             tempCond = strTempCond
             condCode = strCondCode
-            AddClothingItemsMyListView(strWdrItems)
+            AddClothingItems(strWdrItems)
             wdrNotify.BalloonTipText = txtCond.Text
             wdrNotify.BalloonTipIcon = ToolTipIcon.Info
             wdrNotify.Text = txtLocation.Text & " " & txtTemp.Text
@@ -306,7 +306,7 @@ Public Class Form1
         End If
 
     End Function
-    Private Sub AddClothingItemsMyListView(ByVal wdrItems As String)
+    Private Sub AddClothingItems(ByVal wdrItems As String)
         Dim myClotheItem, strImgItem, strTitleItem, strDescrItem As String
         lblInfo.Text = "Loading list..."
         Dim intItem As Integer

@@ -37,17 +37,17 @@ Module Program
         If request.HttpMethod = "POST" AndAlso urlPath = "/wdr/ws.asmx" Then
             Dim body As New XmlDocument()
             body.Load(request.InputStream)
-            Dim call1 = CType(body.GetElementsByTagName("Body", SoapNs)(0).FirstChild, XmlElement)
+            Dim operation = CType(body.GetElementsByTagName("Body", SoapNs)(0).FirstChild, XmlElement)
             Dim args As New Dictionary(Of String, String)
-            For Each child As XmlElement In call1.ChildNodes
+            For Each child As XmlElement In operation.ChildNodes
                 args(child.LocalName) = child.InnerText
             Next
             Dim xml As String
             Try
-                Dim result = Service.Invoke(call1.LocalName, args)
+                Dim result = Service.Invoke(operation.LocalName, args)
                 Dim type = If(TypeOf result Is Integer, "", " xsi:type=""xsd:string""")
-                xml = "<" & call1.LocalName & "Response xmlns=""http://weatherdress.me/""><" & call1.LocalName & "Result" & type & ">" &
-                      System.Security.SecurityElement.Escape(result.ToString()) & "</" & call1.LocalName & "Result></" & call1.LocalName & "Response>"
+                xml = "<" & operation.LocalName & "Response xmlns=""http://weatherdress.me/""><" & operation.LocalName & "Result" & type & ">" &
+                      System.Security.SecurityElement.Escape(result.ToString()) & "</" & operation.LocalName & "Result></" & operation.LocalName & "Response>"
             Catch ex As ArgumentException
                 response.StatusCode = 500
                 xml = "<soap:Fault><faultcode>soap:Client</faultcode><faultstring>" & System.Security.SecurityElement.Escape(ex.Message) & "</faultstring></soap:Fault>"
