@@ -596,7 +596,7 @@ Public Class Form1
             " }</script> "
 
         DisplayHtml(WebBrowser1, "<!DOCTYPE html>" & myStyle & _
-                    "" & myMapScript & " <body onload='GetMap();addPin();'>" & _
+                    myMapScript & " <body onload='GetMap();addPin();'>" & _
                     " <div id='mapDiv' style='position:relative; width:984px; height:456px;'></div>" & myjQuery & myjQueryAction & "</body></html>")
 
 
